@@ -22,7 +22,7 @@ Module Wizd
             Dim Context As HttpListenerContext = Listener.GetContext()
             Dim Name As String = Uri.UnescapeDataString(Context.Request.Url.AbsolutePath).TrimStart("/"c)
             If Name = "" Then Name = "head.html"
-            Dim FilePath As String = Path.Combine(Path.Combine(Environment.CurrentDirectory, "skin"), Path.Combine("tvid", Name))
+            Dim FilePath As String = Path.Combine("skin", "tvid", Name)
 
             Dim Body As Byte()
             If File.Exists(FilePath) Then

@@ -1,6 +1,7 @@
 Public Class Form1
 
     Public m_ServerOn As Boolean
+    Private m_Server As Process  ' THE WIZD PROCESS STARTED IN LOAD
     ''' <summary>
     ''' When False, Load does not start wizd.exe and closing does not look for it.
     ''' </summary>
@@ -20,9 +21,9 @@ Public Class Form1
             Dim PS() As Process
             PS = Process.GetProcesses
             For f = 0 To PS.Length - 1
-                ' Matching is by name and ignores case, so every running wizd process is ended,
-                ' not only the one started in Load.
-                If UCase(PS(f).ProcessName) = UCase("wizd") Then PS(f).Kill()
+                ' Matching is by name, ignoring case, and by id, so only the wizd process started
+                ' in Load is ended.
+                If UCase(PS(f).ProcessName) = UCase("wizd") And PS(f).Id = m_Server.Id Then PS(f).Kill()
             Next
             m_ServerOn = False
         End If
@@ -43,6 +44,7 @@ Public Class Form1
             ' test pages are written.
             process1.StartInfo.WorkingDirectory = Application.StartupPath
             process1.Start()
+            m_Server = process1
             ' If Start throws, control jumps to Erreur before this line and m_ServerOn stays
             ' False.
             m_ServerOn = True
